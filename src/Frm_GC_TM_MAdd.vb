@@ -1,0 +1,42 @@
+Public Class Frm_GC_TM_MAdd
+
+    Private Sub RadButton_GC_TM_Apply_Click(ByVal sender As Object, ByVal e As EventArgs) Handles RadButton_GC_TM_Apply.Click
+
+        My.Settings.Loading = True
+
+        Dim T_Count As Integer = Convert.ToInt32(RadSpinEditor1.Value)
+
+        Dim Inc_Count As Integer = Convert.ToInt32(RadSpinEditor2.Value)
+
+        ' Count 10, step 3 adds ids Start, Start+3, Start+6 and Start+9, so four teams.
+        For I As Integer = 0 To T_Count - 1 Step Inc_Count
+
+            Dim TeamId As Integer = Convert.ToInt32(RadSpinEditor_GC_TM_TeamId.Value + I)
+
+            Edit.GC_TM_MAdd(TeamId)
+        Next
+
+        ' Needs at least one selected cell in the main grid; if the first one is empty, its row is
+        ' deleted.
+        If CType(Frm_Main.RadGridView_GC_TM.SelectedCells, System.Collections.ObjectModel.ReadOnlyCollection(Of Telerik.WinControls.UI.GridViewCellInfo)).Item(0).Value = "" Then
+
+            CType(Frm_Main.RadGridView_GC_TM.SelectedCells, System.Collections.ObjectModel.ReadOnlyCollection(Of Telerik.WinControls.UI.GridViewCellInfo)).Item(0).RowInfo.Delete()
+
+        End If
+
+        My.Settings.Loading = False
+
+        Me.Close()
+
+    End Sub
+
+    Private Sub Frm_GC_TM_MAdd_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+        ' With nothing selected, the type defaults to "National", the first item.
+        If RadDropDownList_GC_TM_TeamType.SelectedIndex = -1 Then
+            RadDropDownList_GC_TM_TeamType.SelectedIndex = 0
+        End If
+
+    End Sub
+
+End Class

@@ -1,0 +1,198 @@
+Module SoundMaster
+    ''' <summary>
+    ''' Relative path, so it resolves against the process's current directory, not the executable's
+    ''' folder.
+    ''' </summary>
+    Public TempFolder As String = "Binaries" + "\" + "temp" + "\"
+    Public tempFilename_GC_TM As String = "gc_tm_file"
+    Public tempFilename_GC_PL As String = "gc_pl_file"
+    Public tempFilename_SA_TM As String = "sa_tm_file"
+    Public tempFilename_SA_PL As String = "sa_pl_file"
+    Public tempFilename_C As String = "c_file"
+
+    ''' <summary>
+    ''' Syncs the ribbon groups and the Save button with the selected tab and the first selected
+    ''' cell. Tabs are matched by caption, so renaming a tab page silently stops its branch from
+    ''' running.
+    ''' </summary>
+    Sub Tick_Main()
+        Dim colindex As Integer
+        Dim rowindex As Integer
+
+        ' Each branch first disables Edit and Sound Options and sets CurrentAdxSlot to 0, then
+        ' re-enables from the current selection. This means every call overwrites any slot value
+        ' set since the last call.
+        If Frm_Main.RadPageView_Main.SelectedPage.Text = "Game Commentary" Then
+            If Frm_Main.RadPageView_GC.SelectedPage.Text = "Teams" Then
+
+                Frm_Main.RadRibbonBarGroup_Edit.Enabled = False
+                Frm_Main.RadRibbonBarGroup_SoundOptions.Enabled = False
+                My.Settings.CurrentAdxSlot = 0
+
+                Frm_Main.RadRibbonBarGroup_File.Text = "G.C Teams File"
+                Frm_Main.RadRibbonBarGroup_Edit.Text = "Edit G.C Teams"
+                Frm_Main.RadRibbonBarGroup_SoundOptions.Text = "G.C Teams Sound Option"
+
+                If Frm_Main.RadGridView_GC_TM.SelectedCells.Count > 0 Then
+                    Frm_Main.RadRibbonBarGroup_Edit.Enabled = True
+                    Frm_Main.RadRibbonBarGroup_SoundOptions.Enabled = True
+
+                    rowindex = Frm_Main.RadGridView_GC_TM.SelectedCells(0).RowInfo.Index
+                    colindex = Frm_Main.RadGridView_GC_TM.SelectedCells(0).ColumnInfo.Index
+                    ' The first three columns (indexes 0 to 2) carry no sound, so Sound Options
+                    ' applies only from index 3 onward.
+                    If colindex > 2 Then
+                        Frm_Main.RadRibbonBarGroup_SoundOptions.Enabled = True
+                    Else
+                        Frm_Main.RadRibbonBarGroup_SoundOptions.Enabled = False
+
+                    End If
+                End If
+                ' Save stays disabled until a file path is stored for this table.
+                If My.Settings.Files_GC_TM = "" Then
+                    Frm_Main.RadButtonElement_Save.Enabled = False
+                Else
+                    Frm_Main.RadButtonElement_Save.Enabled = True
+                End If
+            End If
+
+            ' This tab has no selection check, so Edit and Sound Options always stay disabled
+            ' here.
+            If Frm_Main.RadPageView_GC.SelectedPage.Text = "Players" Then
+
+                Frm_Main.RadRibbonBarGroup_Edit.Enabled = False
+                Frm_Main.RadRibbonBarGroup_SoundOptions.Enabled = False
+                My.Settings.CurrentAdxSlot = 0
+
+                If My.Settings.Files_GC_PL = "" Then
+                    Frm_Main.RadButtonElement_Save.Enabled = False
+                Else
+                    Frm_Main.RadButtonElement_Save.Enabled = True
+                End If
+                Frm_Main.RadRibbonBarGroup_File.Text = "G.C Players File"
+                Frm_Main.RadRibbonBarGroup_Edit.Text = "Edit G.C Players"
+                Frm_Main.RadRibbonBarGroup_SoundOptions.Text = "G.C Players Sound Option"
+            End If
+        End If
+
+        If Frm_Main.RadPageView_Main.SelectedPage.Text = "Stadium Announcer" Then
+
+            If Frm_Main.RadPageView_SA.SelectedPage.Text = "Teams" Then
+
+                Frm_Main.RadRibbonBarGroup_Edit.Enabled = False
+                Frm_Main.RadRibbonBarGroup_SoundOptions.Enabled = False
+                My.Settings.CurrentAdxSlot = 0
+
+                If My.Settings.Files_SA_TM = "" Then
+                    Frm_Main.RadButtonElement_Save.Enabled = False
+                Else
+                    Frm_Main.RadButtonElement_Save.Enabled = True
+                End If
+
+                Frm_Main.RadRibbonBarGroup_File.Text = "S.A Teams File"
+                Frm_Main.RadRibbonBarGroup_Edit.Text = "Edit S.A Teams"
+                Frm_Main.RadRibbonBarGroup_SoundOptions.Text = "S.A Teams Sound Option"
+
+                If Frm_Main.RadGridView_SA_TM.SelectedCells.Count > 0 Then
+                    Frm_Main.RadRibbonBarGroup_Edit.Enabled = True
+                    Frm_Main.RadRibbonBarGroup_SoundOptions.Enabled = True
+                    rowindex = Frm_Main.RadGridView_SA_TM.SelectedCells(0).RowInfo.Index
+                    colindex = Frm_Main.RadGridView_SA_TM.SelectedCells(0).ColumnInfo.Index
+                    If colindex > 2 Then
+                        Frm_Main.RadRibbonBarGroup_SoundOptions.Enabled = True
+                    Else
+                        Frm_Main.RadRibbonBarGroup_SoundOptions.Enabled = False
+                    End If
+                End If
+            End If
+
+            If Frm_Main.RadPageView_SA.SelectedPage.Text = "Players" Then
+
+                Frm_Main.RadRibbonBarGroup_Edit.Enabled = False
+                Frm_Main.RadRibbonBarGroup_SoundOptions.Enabled = False
+                My.Settings.CurrentAdxSlot = 0
+
+                If My.Settings.Files_SA_PL = "" Then
+                    Frm_Main.RadButtonElement_Save.Enabled = False
+                Else
+                    Frm_Main.RadButtonElement_Save.Enabled = True
+                End If
+
+                Frm_Main.RadRibbonBarGroup_File.Text = "S.A Players File"
+                Frm_Main.RadRibbonBarGroup_Edit.Text = "Edit S.A Players"
+                Frm_Main.RadRibbonBarGroup_SoundOptions.Text = "S.A Players Sound Option"
+
+                ' Unlike the team tables, Sound Options is left to the column test alone.
+                If Frm_Main.RadGridView_SA_PL.SelectedCells.Count > 0 Then
+                    Frm_Main.RadRibbonBarGroup_Edit.Enabled = True
+                    colindex = Frm_Main.RadGridView_SA_PL.SelectedCells(0).ColumnInfo.Index
+                    rowindex = Frm_Main.RadGridView_SA_PL.SelectedCells(0).RowInfo.Index
+                    If colindex > 2 Then
+                        Frm_Main.RadRibbonBarGroup_SoundOptions.Enabled = True
+                    Else
+                        Frm_Main.RadRibbonBarGroup_SoundOptions.Enabled = False
+                    End If
+                End If
+            End If
+        End If
+
+        If Frm_Main.RadPageView_Main.SelectedPage.Text = "Chants" Then
+
+            Frm_Main.RadRibbonBarGroup_Edit.Enabled = False
+            My.Settings.CurrentAdxSlot = 0
+            Frm_Main.RadRibbonBarGroup_Edit.Enabled = False
+            Frm_Main.RadRibbonBarGroup_SoundOptions.Enabled = False
+
+            If My.Settings.Files_Ch = "" Then
+                Frm_Main.RadButtonElement_Save.Enabled = False
+            Else
+                Frm_Main.RadButtonElement_Save.Enabled = True
+            End If
+
+            Frm_Main.RadRibbonBarGroup_File.Text = "Chants File"
+            Frm_Main.RadRibbonBarGroup_Edit.Text = "Edit Chants"
+            Frm_Main.RadRibbonBarGroup_SoundOptions.Text = "Chants Sound Option"
+
+            If Frm_Main.RadGridView_C.SelectedCells.Count > 0 Then
+                Frm_Main.RadRibbonBarGroup_Edit.Enabled = True
+                rowindex = Frm_Main.RadGridView_C.SelectedCells(0).RowInfo.Index
+                colindex = Frm_Main.RadGridView_C.SelectedCells(0).ColumnInfo.Index
+
+                ' Sound columns here are indexes 2 to 38, except 20. For example, columns 2, 19,
+                ' 21 and 38 enable Sound Options, while 1, 20 and 39 do not.
+                If colindex > 1 And colindex <> 20 And colindex < 39 Then
+                    Frm_Main.RadRibbonBarGroup_SoundOptions.Enabled = True
+                Else
+                    Frm_Main.RadRibbonBarGroup_SoundOptions.Enabled = False
+                End If
+            End If
+
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Opens the file for the visible table, matched by tab caption like Tick_Main. If no caption
+    ''' matches, nothing is opened.
+    ''' </summary>
+    Sub Open()
+
+        If Frm_Main.RadPageView_Main.SelectedPage.Text = "Game Commentary" Then
+
+            If Frm_Main.RadPageView_GC.SelectedPage.Text = "Teams" Then Open_GC_TM()
+            If Frm_Main.RadPageView_GC.SelectedPage.Text = "Players" Then Open_GC_PL()
+        End If
+
+        If Frm_Main.RadPageView_Main.SelectedPage.Text = "Stadium Announcer" Then
+
+            If Frm_Main.RadPageView_SA.SelectedPage.Text = "Teams" Then Open_SA_TM()
+            If Frm_Main.RadPageView_SA.SelectedPage.Text = "Players" Then Open_SA_PL()
+
+        End If
+
+        If Frm_Main.RadPageView_Main.SelectedPage.Text = "Chants" Then Open_Ch()
+
+
+    End Sub
+
+End Module
