@@ -17,9 +17,9 @@ Public Class Frm_Settings
         ' An empty path leaves the previous Settings_ComName unchanged.
         If Not RadTextBox_GF_ComFile.Text = "" Then
             Dim name As String = RadTextBox_GF_ComFile.Text
-            ' This keeps only the file name. For example, "C:\x\dt00_x.img" gives "dt00_x.img".
-            ' With no backslash, LastIndexOf returns -1, so the whole text is kept.
-            Dim number As String = name.Substring(name.LastIndexOf("\") + 1)
+            ' This keeps only the file name, after the last \ or /. For example, "C:\x\dt00_x.img"
+            ' gives "dt00_x.img". With neither, LastIndexOfAny returns -1, so the whole text is kept.
+            Dim number As String = name.Substring(name.LastIndexOfAny({"\"c, "/"c}) + 1)
             My.Settings.Settings_ComName = number
         End If
 
