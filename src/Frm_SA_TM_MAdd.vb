@@ -1,0 +1,6 @@
+''' <summary>
+''' The designer sets up only the form itself; it holds no controls.
+''' </summary>
+Public Class Frm_SA_TM_MAdd
+
+End Class
