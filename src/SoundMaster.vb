@@ -195,4 +195,71 @@ Module SoundMaster
 
     End Sub
 
+    ''' <summary>
+    ''' Opens a G.C Teams file and fills its grid from the unpacked table: a UInt32 count, then one
+    ''' 60-byte record per team (see Edit_ShowDialog). Without a file name the user picks one.
+    ''' </summary>
+    Sub Open_GC_TM(Optional ByVal FileName As String = Nothing)
+        FileName = Open_File(FileName, tempFilename_GC_TM)
+        If FileName = "" Then Exit Sub
+        My.Settings.Files_GC_TM = FileName
+
+        ' As in GC_TM_Add, Loading keeps GC_TM_DirectApply from writing while the rows are filled.
+        My.Settings.Loading = True
+        Frm_Main.RadGridView_GC_TM.Rows.Clear()
+        Dim Br_gc_tm_file As New System.IO.BinaryReader(System.IO.File.OpenRead(Edit.temp_gc_teams_file))
+        Dim Team_Count As UInteger = Br_gc_tm_file.ReadUInt32
+        For Team_Index As Integer = 0 To CInt(Team_Count) - 1
+            Br_gc_tm_file.BaseStream.Seek(Team_Index * 60 + 4, System.IO.SeekOrigin.Begin)
+            Dim Row As New List(Of Object) From {"Unknow!!!", Br_gc_tm_file.ReadUInt16}
+            Row.Add(If(Br_gc_tm_file.ReadUInt16 = 1, "Club", "National"))
+            For Value As Integer = 1 To 13
+                Row.Add(Br_gc_tm_file.ReadUInt32)
+            Next
+            Frm_Main.RadGridView_GC_TM.Rows.Add(Row.ToArray)
+        Next
+        Br_gc_tm_file.Close()
+        Common.Get_TeamsOrPlayerNames(Frm_Main.RadGridView_GC_TM, Frm_Main.ListBox_Database_Teams_Id, Frm_Main.ListBox_Database_Teams_Names)
+        My.Settings.Loading = False
+    End Sub
+
+    ' The other tables' record layouts are not known, so their files are only unpacked.
+    Sub Open_GC_PL(Optional ByVal FileName As String = Nothing)
+        FileName = Open_File(FileName, tempFilename_GC_PL)
+        If Not FileName = "" Then My.Settings.Files_GC_PL = FileName
+    End Sub
+
+    Sub Open_SA_TM(Optional ByVal FileName As String = Nothing)
+        FileName = Open_File(FileName, tempFilename_SA_TM)
+        If Not FileName = "" Then My.Settings.Files_SA_TM = FileName
+    End Sub
+
+    Sub Open_SA_PL(Optional ByVal FileName As String = Nothing)
+        FileName = Open_File(FileName, tempFilename_SA_PL)
+        If Not FileName = "" Then My.Settings.Files_SA_PL = FileName
+    End Sub
+
+    Sub Open_Ch(Optional ByVal FileName As String = Nothing)
+        FileName = Open_File(FileName, tempFilename_C)
+        If Not FileName = "" Then My.Settings.Files_Ch = FileName
+    End Sub
+
+    ''' <summary>
+    ''' Copies the game file into the temp folder and unpacks it to TempFolder, tempFilename and
+    ''' ".u.upk\file_0". Returns the file's path, or "" when the user cancels the dialog.
+    ''' </summary>
+    Function Open_File(ByVal FileName As String, ByVal tempFilename As String) As String
+        If FileName Is Nothing Then
+            Dim FileDialog As OpenFileDialog = New OpenFileDialog()
+            FileDialog.Filter = "bin|*.bin|Allfiles|*.*"
+            If Not FileDialog.ShowDialog() = DialogResult.OK Then Return ""
+            FileName = FileDialog.FileName
+        End If
+        System.IO.Directory.CreateDirectory(TempFolder)
+        System.IO.File.Copy(FileName, TempFolder & tempFilename, True)
+        Common.Decompress_1(TempFolder & tempFilename, TempFolder & tempFilename & ".u", True)
+        Common.UnPackfile(TempFolder & tempFilename & ".u")
+        Return FileName
+    End Function
+
 End Module
