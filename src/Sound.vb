@@ -144,6 +144,8 @@ Module Sound
             Dim ImgPath As String = My.Settings.Settings_Com_img
             Dim KServerPath As String = My.Settings.Settings_KF_img & "\" & My.Settings.Settings_ComName
             If Not ImgPath = "" Then
+                ' Only a preview makes the sound folder otherwise, and ExportbinFromImg needs it.
+                System.IO.Directory.CreateDirectory(SoundMaster.TempFolder & "sound")
                 Common.ExportbinFromImg(ImgPath, "\sound\soundtemp", Slot)
                 ' The path is relative, so it resolves against the process's working directory.
                 System.IO.File.Copy("Binaries\temp\sound\soundtemp_U_" & Slot, ExportPath, True)
