@@ -34,7 +34,12 @@ Namespace Telerik.WinControls.UI
             Controls.Add(Grid)
             AddHandler Grid.CurrentCellChanged, Sub() RaiseEvent SelectionChanged(Me, EventArgs.Empty)
             AddHandler Grid.RowsAdded, Sub() RaiseEvent RowsChanged(Me, New GridViewCollectionChangedEventArgs)
-            AddHandler Grid.RowsRemoved, Sub() RaiseEvent RowsChanged(Me, New GridViewCollectionChangedEventArgs)
+            AddHandler Grid.RowsRemoved, Sub()
+                                             RaiseEvent RowsChanged(Me, New GridViewCollectionChangedEventArgs)
+                                             ' Mono raises CurrentCellChanged while the removed row is still in the
+                                             ' grid: tell of the current cell again, now that its index is final.
+                                             RaiseEvent SelectionChanged(Me, EventArgs.Empty)
+                                         End Sub
             AddHandler Grid.CellBeginEdit, Sub(s, e)
                                                editCell = Grid(e.ColumnIndex, e.RowIndex)
                                                editOld = Convert.ToString(editCell.Value)
