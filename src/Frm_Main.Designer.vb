@@ -111,7 +111,7 @@ Partial Class Frm_Main
         Me.RadRibbonBar1.Size = New System.Drawing.Size(1008, 160)
         Me.RadRibbonBar1.StartMenuItems.AddRange(New Telerik.WinControls.RadItem() {Me.RadMenuItem_Settings, Me.RadMenuItem_FilesMap})
         Me.RadRibbonBar1.TabIndex = 0
-        Me.RadRibbonBar1.Text = "PES 2013 Sound Master v2"
+        Me.RadRibbonBar1.Text = "Sound Editor"
         Me.RadRibbonBar1.ThemeName = "Breeze"
         '
         'RibbonTab1
@@ -448,7 +448,7 @@ Partial Class Frm_Main
         Me.Name = "Frm_Main"
         Me.RootElement.ApplyShapeToControl = True
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "PES 2013 Sound Master v2"
+        Me.Text = "Sound Editor"
         Me.ThemeName = "Breeze"
         CType(Me.RadRibbonBar1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.RadPageView_Main, System.ComponentModel.ISupportInitialize).EndInit()

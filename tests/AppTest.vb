@@ -14,7 +14,7 @@ Imports App = PES_2013_Sound_Master_v2
 Public MustInherit Class AppTest
     Implements IDisposable
 
-    Protected ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "soundmaster-" & Guid.NewGuid().ToString("N"))
+    Protected ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "soundeditor-" & Guid.NewGuid().ToString("N"))
     Private ReadOnly Timers As New List(Of Timer)
     Private Failure As Exception
 
