@@ -45,9 +45,8 @@ Public Class Frm_GC_TM_Add
     Private Sub PictureBox_GC_TM_VP_V1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox_GC_TM_VP_V1.Click
         Dim SlotNo As Int32
 
-        ' CInt throws on empty or non-numeric text. Rounded text such as "2.5" becomes 2, since
-        ' CInt rounds to even.
-        SlotNo = CInt(RadTextBox_GC_TM_VP_V1.Text)
+        ' A slot box that does not hold a whole number plays nothing.
+        If Not Integer.TryParse(RadTextBox_GC_TM_VP_V1.Text, SlotNo) Then Exit Sub
         Get_Sound_Slot_Comm(SlotNo)
         PlaySound(SlotNo)
     End Sub
@@ -55,7 +54,7 @@ Public Class Frm_GC_TM_Add
     Private Sub PictureBox_GC_TM_VP_V2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox_GC_TM_VP_V2.Click
         Dim SlotNo As Int32
 
-        SlotNo = CInt(RadTextBox_GC_TM_VP_V2.Text)
+        If Not Integer.TryParse(RadTextBox_GC_TM_VP_V2.Text, SlotNo) Then Exit Sub
         Get_Sound_Slot_Comm(SlotNo)
         PlaySound(SlotNo)
     End Sub
@@ -63,7 +62,7 @@ Public Class Frm_GC_TM_Add
     Private Sub PictureBox_GC_TM_VP_T0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox_GC_TM_VP_T0.Click
         Dim SlotNo As Int32
 
-        SlotNo = CInt(RadTextBox_GC_TM_VP_T0.Text)
+        If Not Integer.TryParse(RadTextBox_GC_TM_VP_T0.Text, SlotNo) Then Exit Sub
         Get_Sound_Slot_Comm(SlotNo)
         PlaySound(SlotNo)
     End Sub
@@ -71,7 +70,7 @@ Public Class Frm_GC_TM_Add
     Private Sub PictureBox_GC_TM_VP_T1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox_GC_TM_VP_T1.Click
         Dim SlotNo As Int32
 
-        SlotNo = CInt(RadTextBox_GC_TM_VP_T1.Text)
+        If Not Integer.TryParse(RadTextBox_GC_TM_VP_T1.Text, SlotNo) Then Exit Sub
         Get_Sound_Slot_Comm(SlotNo)
         PlaySound(SlotNo)
     End Sub
@@ -79,7 +78,7 @@ Public Class Frm_GC_TM_Add
     Private Sub PictureBox_GC_TM_VP_T2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox_GC_TM_VP_T2.Click
         Dim SlotNo As Int32
 
-        SlotNo = CInt(RadTextBox_GC_TM_VP_T2.Text)
+        If Not Integer.TryParse(RadTextBox_GC_TM_VP_T2.Text, SlotNo) Then Exit Sub
         Get_Sound_Slot_Comm(SlotNo)
         PlaySound(SlotNo)
     End Sub
@@ -87,7 +86,7 @@ Public Class Frm_GC_TM_Add
     Private Sub PictureBox_GC_TM_VP_T3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox_GC_TM_VP_T3.Click
         Dim SlotNo As Int32
 
-        SlotNo = CInt(RadTextBox_GC_TM_VP_T3.Text)
+        If Not Integer.TryParse(RadTextBox_GC_TM_VP_T3.Text, SlotNo) Then Exit Sub
         Get_Sound_Slot_Comm(SlotNo)
         PlaySound(SlotNo)
     End Sub
@@ -95,7 +94,7 @@ Public Class Frm_GC_TM_Add
     Private Sub PictureBox_GC_TM_VP_T4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox_GC_TM_VP_T4.Click
         Dim SlotNo As Int32
 
-        SlotNo = CInt(RadTextBox_GC_TM_VP_T4.Text)
+        If Not Integer.TryParse(RadTextBox_GC_TM_VP_T4.Text, SlotNo) Then Exit Sub
         Get_Sound_Slot_Comm(SlotNo)
         PlaySound(SlotNo)
     End Sub
@@ -103,7 +102,7 @@ Public Class Frm_GC_TM_Add
     Private Sub PictureBox_GC_TM_VP_T5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox_GC_TM_VP_T5.Click
         Dim SlotNo As Int32
 
-        SlotNo = CInt(RadTextBox_GC_TM_VP_T5.Text)
+        If Not Integer.TryParse(RadTextBox_GC_TM_VP_T5.Text, SlotNo) Then Exit Sub
         Get_Sound_Slot_Comm(SlotNo)
         PlaySound(SlotNo)
     End Sub
@@ -111,7 +110,7 @@ Public Class Frm_GC_TM_Add
     Private Sub PictureBox_GC_TM_VP_T6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox_GC_TM_VP_T6.Click
         Dim SlotNo As Int32
 
-        SlotNo = CInt(RadTextBox_GC_TM_VP_T6.Text)
+        If Not Integer.TryParse(RadTextBox_GC_TM_VP_T6.Text, SlotNo) Then Exit Sub
         Get_Sound_Slot_Comm(SlotNo)
         PlaySound(SlotNo)
     End Sub
@@ -119,7 +118,7 @@ Public Class Frm_GC_TM_Add
     Private Sub PictureBox_GC_TM_VP_T7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox_GC_TM_VP_T7.Click
         Dim SlotNo As Int32
 
-        SlotNo = CInt(RadTextBox_GC_TM_VP_T7.Text)
+        If Not Integer.TryParse(RadTextBox_GC_TM_VP_T7.Text, SlotNo) Then Exit Sub
         Get_Sound_Slot_Comm(SlotNo)
         PlaySound(SlotNo)
     End Sub
@@ -127,7 +126,7 @@ Public Class Frm_GC_TM_Add
     Private Sub PictureBox_GC_TM_VP_TB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox_GC_TM_VP_TB.Click
         Dim SlotNo As Int32
 
-        SlotNo = CInt(RadTextBox_GC_TM_VP_TB.Text)
+        If Not Integer.TryParse(RadTextBox_GC_TM_VP_TB.Text, SlotNo) Then Exit Sub
         Get_Sound_Slot_Comm(SlotNo)
         PlaySound(SlotNo)
     End Sub
@@ -135,7 +134,7 @@ Public Class Frm_GC_TM_Add
     Private Sub PictureBox_GC_TM_VK_T0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox_GC_TM_VK_T0.Click
         Dim SlotNo As Int32
 
-        SlotNo = CInt(RadTextBox_GC_TM_VK_T0.Text)
+        If Not Integer.TryParse(RadTextBox_GC_TM_VK_T0.Text, SlotNo) Then Exit Sub
         Get_Sound_Slot_Comm(SlotNo)
         PlaySound(SlotNo)
     End Sub
@@ -143,7 +142,7 @@ Public Class Frm_GC_TM_Add
     Private Sub PictureBox_GC_TM_VM_T0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox_GC_TM_VM_T0.Click
         Dim SlotNo As Int32
 
-        SlotNo = CInt(RadTextBox_GC_TM_VM_T0.Text)
+        If Not Integer.TryParse(RadTextBox_GC_TM_VM_T0.Text, SlotNo) Then Exit Sub
         Get_Sound_Slot_Comm(SlotNo)
         PlaySound(SlotNo)
     End Sub

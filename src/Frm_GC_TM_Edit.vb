@@ -5,71 +5,83 @@
 Public Class Frm_GC_TM_Edit
 
     Private Sub PictureBox_GC_TM_VP_V1_Click(sender As Object, e As EventArgs) Handles PictureBox_GC_TM_VP_V1.Click
-        ' CInt raises an exception when the slot text is empty or not a whole number, and nothing
-        ' in this handler catches it.
-        Dim Slot_File As Integer = CInt(RadTextBox_GC_TM_VP_V1.Text)
+        ' A slot text that is empty or not a whole number plays nothing.
+        Dim Slot_File As Integer
+        If Not Integer.TryParse(RadTextBox_GC_TM_VP_V1.Text, Slot_File) Then Exit Sub
         ' All twelve play handlers run the same steps in this order on the same slot number. Only
         ' the text box they read differs.
         Sound.Get_Sound_Slot_Comm(Slot_File)
         Call Common.PlaySound(Slot_File)
     End Sub
     Private Sub PictureBox_GC_TM_VP_V2_Click(sender As Object, e As EventArgs) Handles PictureBox_GC_TM_VP_V2.Click
-        Dim Slot_File As Integer = CInt(RadTextBox_GC_TM_VP_V2.Text)
+        Dim Slot_File As Integer
+        If Not Integer.TryParse(RadTextBox_GC_TM_VP_V2.Text, Slot_File) Then Exit Sub
         Sound.Get_Sound_Slot_Comm(Slot_File)
         Call Common.PlaySound(Slot_File)
     End Sub
     Private Sub PictureBox_GC_TM_VP_T0_Click(sender As Object, e As EventArgs) Handles PictureBox_GC_TM_VP_T0.Click
-        Dim Slot_File As Integer = CInt(RadTextBox_GC_TM_VP_T0.Text)
+        Dim Slot_File As Integer
+        If Not Integer.TryParse(RadTextBox_GC_TM_VP_T0.Text, Slot_File) Then Exit Sub
         Sound.Get_Sound_Slot_Comm(Slot_File)
         Call Common.PlaySound(Slot_File)
     End Sub
     Private Sub PictureBox_GC_TM_VP_T1_Click(sender As Object, e As EventArgs) Handles PictureBox_GC_TM_VP_T1.Click
-        Dim Slot_File As Integer = CInt(RadTextBox_GC_TM_VP_T1.Text)
+        Dim Slot_File As Integer
+        If Not Integer.TryParse(RadTextBox_GC_TM_VP_T1.Text, Slot_File) Then Exit Sub
         Sound.Get_Sound_Slot_Comm(Slot_File)
         Call Common.PlaySound(Slot_File)
     End Sub
     Private Sub PictureBox_GC_TM_VP_T2_Click(sender As Object, e As EventArgs) Handles PictureBox_GC_TM_VP_T2.Click
-        Dim Slot_File As Integer = CInt(RadTextBox_GC_TM_VP_T2.Text)
+        Dim Slot_File As Integer
+        If Not Integer.TryParse(RadTextBox_GC_TM_VP_T2.Text, Slot_File) Then Exit Sub
         Sound.Get_Sound_Slot_Comm(Slot_File)
         Call Common.PlaySound(Slot_File)
     End Sub
     Private Sub PictureBox_GC_TM_VP_T3_Click(sender As Object, e As EventArgs) Handles PictureBox_GC_TM_VP_T3.Click
-        Dim Slot_File As Integer = CInt(RadTextBox_GC_TM_VP_T3.Text)
+        Dim Slot_File As Integer
+        If Not Integer.TryParse(RadTextBox_GC_TM_VP_T3.Text, Slot_File) Then Exit Sub
         Sound.Get_Sound_Slot_Comm(Slot_File)
         Call Common.PlaySound(Slot_File)
     End Sub
     Private Sub PictureBox_GC_TM_VP_T4_Click(sender As Object, e As EventArgs) Handles PictureBox_GC_TM_VP_T4.Click
-        Dim Slot_File As Integer = CInt(RadTextBox_GC_TM_VP_T4.Text)
+        Dim Slot_File As Integer
+        If Not Integer.TryParse(RadTextBox_GC_TM_VP_T4.Text, Slot_File) Then Exit Sub
         Sound.Get_Sound_Slot_Comm(Slot_File)
         Call Common.PlaySound(Slot_File)
     End Sub
     Private Sub PictureBox_GC_TM_VP_T5_Click(sender As Object, e As EventArgs) Handles PictureBox_GC_TM_VP_T5.Click
-        Dim Slot_File As Integer = CInt(RadTextBox_GC_TM_VP_T5.Text)
+        Dim Slot_File As Integer
+        If Not Integer.TryParse(RadTextBox_GC_TM_VP_T5.Text, Slot_File) Then Exit Sub
         Sound.Get_Sound_Slot_Comm(Slot_File)
         Call Common.PlaySound(Slot_File)
     End Sub
     Private Sub PictureBox_GC_TM_VP_T6_Click(sender As Object, e As EventArgs) Handles PictureBox_GC_TM_VP_T6.Click
-        Dim Slot_File As Integer = CInt(RadTextBox_GC_TM_VP_T6.Text)
+        Dim Slot_File As Integer
+        If Not Integer.TryParse(RadTextBox_GC_TM_VP_T6.Text, Slot_File) Then Exit Sub
         Sound.Get_Sound_Slot_Comm(Slot_File)
         Call Common.PlaySound(Slot_File)
     End Sub
     Private Sub PictureBox_GC_TM_VP_T7_Click(sender As Object, e As EventArgs) Handles PictureBox_GC_TM_VP_T7.Click
-        Dim Slot_File As Integer = CInt(RadTextBox_GC_TM_VP_T7.Text)
+        Dim Slot_File As Integer
+        If Not Integer.TryParse(RadTextBox_GC_TM_VP_T7.Text, Slot_File) Then Exit Sub
         Sound.Get_Sound_Slot_Comm(Slot_File)
         Call Common.PlaySound(Slot_File)
     End Sub
     Private Sub PictureBox_GC_TM_VP_TB_Click(sender As Object, e As EventArgs) Handles PictureBox_GC_TM_VP_TB.Click
-        Dim Slot_File As Integer = CInt(RadTextBox_GC_TM_VP_TB.Text)
+        Dim Slot_File As Integer
+        If Not Integer.TryParse(RadTextBox_GC_TM_VP_TB.Text, Slot_File) Then Exit Sub
         Sound.Get_Sound_Slot_Comm(Slot_File)
         Call Common.PlaySound(Slot_File)
     End Sub
     Private Sub PictureBox_GC_TM_VK_T0_Click(sender As Object, e As EventArgs) Handles PictureBox_GC_TM_VK_T0.Click
-        Dim Slot_File As Integer = CInt(RadTextBox_GC_TM_VK_T0.Text)
+        Dim Slot_File As Integer
+        If Not Integer.TryParse(RadTextBox_GC_TM_VK_T0.Text, Slot_File) Then Exit Sub
         Sound.Get_Sound_Slot_Comm(Slot_File)
         Call Common.PlaySound(Slot_File)
     End Sub
     Private Sub PictureBox_GC_TM_VM_T0_Click(sender As Object, e As EventArgs) Handles PictureBox_GC_TM_VM_T0.Click
-        Dim Slot_File As Integer = CInt(RadTextBox_GC_TM_VM_T0.Text)
+        Dim Slot_File As Integer
+        If Not Integer.TryParse(RadTextBox_GC_TM_VM_T0.Text, Slot_File) Then Exit Sub
         Sound.Get_Sound_Slot_Comm(Slot_File)
         Call Common.PlaySound(Slot_File)
     End Sub
