@@ -396,9 +396,8 @@ Module Edit
             VK_T0, _
                VM_T0 As UInt32
 
-        ' CUInt throws for text that is empty, non-numeric or outside 0 to 4294967295. Each field
-        ' is written right after its conversion, so a failure leaves the earlier fields of this
-        ' record already changed in the file.
+        ' The dialog's Apply calls this only once every value box holds a whole number from 0 to
+        ' 4294967295, so CUInt does not throw between the writes below.
         VP_V1 = CUInt(Frm_GC_TM_Edit.RadTextBox_GC_TM_VP_V1.Text)
         Bw_gc_tm_file.BaseStream.Seek(Index * 60 + 8, SeekOrigin.Begin)
         Bw_gc_tm_file.Write(VP_V1)
@@ -494,12 +493,18 @@ Module Edit
         ' Add and MAdd set Loading to True while they fill a new grid row, so during that time
         ' this method leaves the file untouched.
         If My.Settings.Loading = False Then
+            ' A row whose id is not a whole number from 0 to 65535, or one of whose values is not one
+            ' from 0 to 4294967295, is not written: the file keeps the record until the row is mended.
+            Dim Row As Telerik.WinControls.UI.GridViewRowInfo = Frm_Main.RadGridView_GC_TM.Rows(Team_Index)
+            If Not UShort.TryParse(CStr(Row.Cells(1).Value), Nothing) OrElse Enumerable.Range(3, 13).Any(Function(Column) Not UInteger.TryParse(CStr(Row.Cells(Column).Value), Nothing)) Then
+                MsgBox("The team id must be a whole number from 0 to 65535, and each value one from 0 to 4294967295.", vbOKOnly, "Error")
+                Exit Sub
+            End If
             Dim Bw_gc_tm_file As BinaryWriter = New BinaryWriter(File.Open(temp_gc_teams_file, FileMode.Open))
 
             ' Team Id
             Dim TeamId As UInt16
-            ' CUShort throws for cell values outside 0 to 65535, and the throw happens before the
-            ' id is written.
+            ' The row was checked above, so neither CUShort nor the UInt32 conversions below throw.
             TeamId = CUShort(Frm_Main.RadGridView_GC_TM.Rows(Team_Index).Cells(1).Value)
             Bw_gc_tm_file.BaseStream.Seek(Team_Index * 60 + 4, SeekOrigin.Begin)
             Bw_gc_tm_file.Write(TeamId)
