@@ -133,7 +133,7 @@ Module Edit
         If Frm_Main.RadPageView_Main.SelectedPage.Text = "Stadium Announcer" Then
             '==================================================================================================
             '================================ TEAMS ===========================================================
-            If Frm_Main.RadPageView_SA.SelectedPage.Text = "Teams" Then
+            If Frm_Main.RadPageView_SA.SelectedPage.Text = "Teams" AndAlso Frm_Main.RadGridView_SA_TM.SelectedCells.Count > 0 Then
                 Dim Team_Index As Integer
 
                 Team_Index = Frm_Main.RadGridView_SA_TM.SelectedCells(0).RowInfo.Index
@@ -143,7 +143,7 @@ Module Edit
             End If
             '==================================================================================================
             '================================ PLAYERS =========================================================
-            If Frm_Main.RadPageView_SA.SelectedPage.Text = "Players" Then
+            If Frm_Main.RadPageView_SA.SelectedPage.Text = "Players" AndAlso Frm_Main.RadGridView_SA_PL.SelectedCells.Count > 0 Then
                 Dim PL_Index As Integer
 
                 PL_Index = Frm_Main.RadGridView_SA_PL.SelectedCells(0).RowInfo.Index
@@ -198,7 +198,7 @@ Module Edit
 
             '==================================================================================================
             '============================= TEAMS ==============================================================
-            If Frm_Main.RadPageView_SA.SelectedPage.Text = "Teams" Then
+            If Frm_Main.RadPageView_SA.SelectedPage.Text = "Teams" AndAlso Frm_Main.RadGridView_SA_TM.SelectedCells.Count > 0 Then
 
                 Dim Team_Index As Integer
                 Team_Index = Frm_Main.RadGridView_SA_TM.SelectedCells(0).RowInfo.Index
@@ -208,7 +208,7 @@ Module Edit
             End If
             '=============================================================================================
             '============================= PLAYERS =======================================================
-            If Frm_Main.RadPageView_SA.SelectedPage.Text = "Players" Then
+            If Frm_Main.RadPageView_SA.SelectedPage.Text = "Players" AndAlso Frm_Main.RadGridView_SA_PL.SelectedCells.Count > 0 Then
                 Dim PL_Index As Integer
 
                 PL_Index = Frm_Main.RadGridView_SA_PL.SelectedCells(0).RowInfo.Index
@@ -266,7 +266,7 @@ Module Edit
 
             '==================================================================================================
             '============================= TEAMS ==============================================================
-            If Frm_Main.RadPageView_SA.SelectedPage.Text = "Teams" Then
+            If Frm_Main.RadPageView_SA.SelectedPage.Text = "Teams" AndAlso Frm_Main.RadGridView_SA_TM.SelectedCells.Count > 0 Then
 
                 Dim Team_Index As Integer
                 Team_Index = Frm_Main.RadGridView_SA_TM.SelectedCells(0).RowInfo.Index
@@ -276,7 +276,7 @@ Module Edit
             End If
             '=============================================================================================
             '============================= PLAYERS =======================================================
-            If Frm_Main.RadPageView_SA.SelectedPage.Text = "Players" Then
+            If Frm_Main.RadPageView_SA.SelectedPage.Text = "Players" AndAlso Frm_Main.RadGridView_SA_PL.SelectedCells.Count > 0 Then
                 Dim PL_Index As Integer
 
                 PL_Index = Frm_Main.RadGridView_SA_PL.SelectedCells(0).RowInfo.Index

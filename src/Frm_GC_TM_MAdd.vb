@@ -16,9 +16,8 @@ Public Class Frm_GC_TM_MAdd
             Edit.GC_TM_MAdd(TeamId)
         Next
 
-        ' Needs at least one selected cell in the main grid; if the first one is empty, its row is
-        ' deleted.
-        If CType(Frm_Main.RadGridView_GC_TM.SelectedCells, System.Collections.ObjectModel.ReadOnlyCollection(Of Telerik.WinControls.UI.GridViewCellInfo)).Item(0).Value = "" Then
+        ' With a selected cell in the main grid, if the first one is empty, its row is deleted.
+        If Frm_Main.RadGridView_GC_TM.SelectedCells.Count > 0 AndAlso CType(Frm_Main.RadGridView_GC_TM.SelectedCells, System.Collections.ObjectModel.ReadOnlyCollection(Of Telerik.WinControls.UI.GridViewCellInfo)).Item(0).Value = "" Then
 
             CType(Frm_Main.RadGridView_GC_TM.SelectedCells, System.Collections.ObjectModel.ReadOnlyCollection(Of Telerik.WinControls.UI.GridViewCellInfo)).Item(0).RowInfo.Delete()
 

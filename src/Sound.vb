@@ -20,10 +20,10 @@ Module Sound
 
         If Frm_Main.RadPageView_Main.SelectedPage.Text = "Stadium Announcer" Then
             Dim SlotTeam, SlotPlayer As Integer
-            If Frm_Main.RadPageView_SA.SelectedPage.Text = "Teams" Then
+            If Frm_Main.RadPageView_SA.SelectedPage.Text = "Teams" AndAlso Frm_Main.RadGridView_SA_TM.SelectedCells.Count > 0 Then
                 SlotTeam = Frm_Main.RadGridView_SA_TM.SelectedCells(0).Value
             End If
-            If Frm_Main.RadPageView_SA.SelectedPage.Text = "Players" Then
+            If Frm_Main.RadPageView_SA.SelectedPage.Text = "Players" AndAlso Frm_Main.RadGridView_SA_PL.SelectedCells.Count > 0 Then
                 SlotPlayer = Frm_Main.RadGridView_SA_PL.SelectedCells(0).Value
             End If
         End If
@@ -52,10 +52,10 @@ Module Sound
 
         If Frm_Main.RadPageView_Main.SelectedPage.Text = "Stadium Announcer" Then
             Dim SlotTeam, SlotPlayer As Integer
-            If Frm_Main.RadPageView_SA.SelectedPage.Text = "Teams" Then
+            If Frm_Main.RadPageView_SA.SelectedPage.Text = "Teams" AndAlso Frm_Main.RadGridView_SA_TM.SelectedCells.Count > 0 Then
                 SlotTeam = Frm_Main.RadGridView_SA_TM.SelectedCells(0).Value
             End If
-            If Frm_Main.RadPageView_SA.SelectedPage.Text = "Players" Then
+            If Frm_Main.RadPageView_SA.SelectedPage.Text = "Players" AndAlso Frm_Main.RadGridView_SA_PL.SelectedCells.Count > 0 Then
                 SlotPlayer = Frm_Main.RadGridView_SA_PL.SelectedCells(0).Value
             End If
         End If
@@ -84,10 +84,10 @@ Module Sound
 
         If Frm_Main.RadPageView_Main.SelectedPage.Text = "Stadium Announcer" Then
             Dim SlotTeam, SlotPlayer As Integer
-            If Frm_Main.RadPageView_SA.SelectedPage.Text = "Teams" Then
+            If Frm_Main.RadPageView_SA.SelectedPage.Text = "Teams" AndAlso Frm_Main.RadGridView_SA_TM.SelectedCells.Count > 0 Then
                 SlotTeam = Frm_Main.RadGridView_SA_TM.SelectedCells(0).Value
             End If
-            If Frm_Main.RadPageView_SA.SelectedPage.Text = "Players" Then
+            If Frm_Main.RadPageView_SA.SelectedPage.Text = "Players" AndAlso Frm_Main.RadGridView_SA_PL.SelectedCells.Count > 0 Then
                 SlotPlayer = Frm_Main.RadGridView_SA_PL.SelectedCells(0).Value
             End If
         End If
