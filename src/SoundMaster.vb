@@ -56,8 +56,6 @@ Module SoundMaster
                 End If
             End If
 
-            ' This tab has no selection check, so Edit and Sound Options always stay disabled
-            ' here.
             If Frm_Main.RadPageView_GC.SelectedPage.Text = "Players" Then
 
                 Frm_Main.RadRibbonBarGroup_Edit.Enabled = False
@@ -72,6 +70,17 @@ Module SoundMaster
                 Frm_Main.RadRibbonBarGroup_File.Text = "G.C Players File"
                 Frm_Main.RadRibbonBarGroup_Edit.Text = "Edit G.C Players"
                 Frm_Main.RadRibbonBarGroup_SoundOptions.Text = "G.C Players Sound Option"
+
+                If Frm_Main.RadGridView_GC_PL.SelectedCells.Count > 0 Then
+                    Frm_Main.RadRibbonBarGroup_Edit.Enabled = True
+                    colindex = Frm_Main.RadGridView_GC_PL.SelectedCells(0).ColumnInfo.Index
+                    rowindex = Frm_Main.RadGridView_GC_PL.SelectedCells(0).RowInfo.Index
+                    If colindex > 2 Then
+                        Frm_Main.RadRibbonBarGroup_SoundOptions.Enabled = True
+                    Else
+                        Frm_Main.RadRibbonBarGroup_SoundOptions.Enabled = False
+                    End If
+                End If
             End If
         End If
 
