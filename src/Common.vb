@@ -186,7 +186,11 @@ Module Common
             Dim filenames As String() = Directory.GetFiles(Img_Path)
             For Each file As String In filenames
                 Dim file_orginal_name = file.Substring(file.LastIndexOf("\") + 1)
-                Dim file_id As Integer = file_orginal_name.Substring(file_orginal_name.LastIndexOf("_") + 1, file_orginal_name.LastIndexOf(".") - 1 - file_orginal_name.LastIndexOf("_") + 1)
+                ' The slot number is the part between the last "_" and the last "."; a file without
+                ' one is passed over.
+                Dim file_id As Integer
+                Dim id_length As Integer = file_orginal_name.LastIndexOf(".") - 1 - file_orginal_name.LastIndexOf("_")
+                If id_length < 0 OrElse Not Integer.TryParse(file_orginal_name.Substring(file_orginal_name.LastIndexOf("_") + 1, id_length), file_id) Then Continue For
                 If file_id = Index Then
                     System.IO.File.Copy(file, SoundMaster.TempFolder & temp_folder_name & Img_tempName & "_U_" & Index, True)
                 End If

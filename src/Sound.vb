@@ -121,7 +121,7 @@ Module Sound
         If My.Settings.Settings_Sound_Preview = 0 Then
             ' This runs after the archive extraction and writes the same temp name, so when
             ' enabled the mod folder's file replaces the archive's.
-            If Not KServerPath = "" Then Common.CopybinFromKitserver(KServerPath, "soundtemp", "\sound\", Slot)
+            If Not My.Settings.Settings_KF_img = "" Then Common.CopybinFromKitserver(KServerPath, "soundtemp", "\sound\", Slot)
         Else
         End If
     End Sub
@@ -152,7 +152,7 @@ Module Sound
             End If
 
             If My.Settings.Settings_Sound_Export = 0 Then
-                If Not KServerPath = "" Then
+                If Not My.Settings.Settings_KF_img = "" Then
                     Common.CopybinFromKitserver(KServerPath, "soundtemp", "\sound\", Slot)
                     ' This overwrites the archive copy made above, so when enabled the mod folder
                     ' version is the one exported.
@@ -174,16 +174,19 @@ Module Sound
 
             Dim ImgPath As String = My.Settings.Settings_Com_img
             Dim KServerPath As String = My.Settings.Settings_KF_img & "\" & My.Settings.Settings_ComName
-            If Not KServerPath = "" Then
+            If Not My.Settings.Settings_KF_img = "" Then
                 ' Slot numbers come from each file name, taken between the last "_" and the last
                 ' ".". For example, "unnamed_12.adx" gives o = 8, p = 10 and slot 12. A name with
-                ' no dot, or with a non-numeric part there, throws and ends the import.
+                ' no dot there, or with a non-numeric part, is passed over.
+                ' The img's folder in the kitserver folder is made by the first import into it.
+                System.IO.Directory.CreateDirectory(KServerPath)
                 Dim files As String() = System.IO.Directory.GetFiles(KServerPath)
                 For Each file In files
                     Dim Name = file.Substring((file.LastIndexOf("\") + 1))
                     Dim o As Integer = Name.LastIndexOf("_") + 1
                     Dim p As Integer = Name.LastIndexOf(".")
-                    Dim NameInt As Integer = Name.Substring(o, p - o)
+                    Dim NameInt As Integer
+                    If p < o OrElse Not Integer.TryParse(Name.Substring(o, p - o), NameInt) Then Continue For
                     ' Every file with this slot number is removed, whatever its prefix, so only
                     ' the copy written below is left for the slot.
                     If NameInt = Slot Then
