@@ -70,14 +70,11 @@ Module Common
             Dim newinput As Byte() = File.ReadAllBytes(inputfile)
             Dim sizeofnewout As Int32 = compressBoundOF(newinput.Length)
             Dim newoutput As Byte() = New Byte(sizeofnewout) {}
-            CompressByteArray(newoutput, newoutput.Length, newinput, newinput.Length)
+            ' compress sets subsize to the length it wrote.
+            Dim subsize As Int32 = newoutput.Length
+            CompressByteArray(newoutput, subsize, newinput, newinput.Length)
             File.WriteAllBytes(outputfile, newoutput)
             Dim comfilestream As BinaryReader = New BinaryReader(File.OpenRead(outputfile))
-            Dim counter As Long = comfilestream.ReadInt64
-            While counter <> 0
-                counter = comfilestream.ReadInt64
-            End While
-            Dim subsize As Int32 = comfilestream.BaseStream.Position
             comfilestream.BaseStream.Seek(0, SeekOrigin.Begin)
             Dim readednew As Byte() = comfilestream.ReadBytes(subsize)
             comfilestream.Close()

@@ -26,6 +26,13 @@ Public Class RuleTests
         App.Common.UnPackfile("table.u")
         Assert.Equal(Table, File.ReadAllBytes("table.u.upk/file_0"))
         Assert.False(File.Exists("table.u"))
+        ' Data that does not compress leaves no run of zeros to find its end by.
+        Dim Noise(999) As Byte
+        Call New Random(1).NextBytes(Noise)
+        File.WriteAllBytes("noise", Noise)
+        App.Common.Compress_1("noise", "noise.bin")
+        App.Common.Decompress_1("noise.bin", "noise.u", False)
+        Assert.Equal(Noise, File.ReadAllBytes("noise.u"))
     End Sub
 
     <Fact>
