@@ -38,7 +38,7 @@ Public Class Decrypt
         data = System.IO.File.ReadAllBytes(in_path)
 
         _decrypt(data, data.Length)
-        System.IO.File.WriteAllBytes(in_path, data)
+        System.IO.File.WriteAllBytes(output, data)
     End Sub
 
 End Class
