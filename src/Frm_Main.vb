@@ -8,7 +8,7 @@ Public Class Frm_Main
         SoundMaster.Tick_Main()
     End Sub
     Private Sub RadButtonElement_solmetia_Click(sender As Object, e As EventArgs) Handles RadButtonElement_solmetia.Click
-        System.Diagnostics.Process.Start("http:\\www.soundsite.example")
+        System.Diagnostics.Process.Start("http://www.soundsite.example")
     End Sub
 
     Private Sub RadMenuItem_Settings_Click(sender As Object, e As EventArgs) Handles RadMenuItem_Settings.Click
