@@ -261,7 +261,7 @@ Module Common
                     Dim end_offset_name As Integer = file_db_read.BaseStream.Position
                     Dim length_name = end_offset_name - (current_offset + name_offset)
                     file_db_read.BaseStream.Seek(current_offset + name_offset, SeekOrigin.Begin)
-                    Player_Name = file_db_read.ReadChars(length_name)
+                    Player_Name = Text.Encoding.UTF8.GetString(file_db_read.ReadBytes(length_name - 1))
 
                     Frm_Main.ListBox_Database_Players_Id.Items.Add(Players_Id)
                     Frm_Main.ListBox_Database_Players_Names.Items.Add(Player_Name)
@@ -292,7 +292,7 @@ Module Common
                     Dim end_offset_name As Integer = file_db_read.BaseStream.Position
                     Dim length_name = end_offset_name - (current_offset + Zro_Id_offset)
                     file_db_read.BaseStream.Seek(current_offset + Zro_Id_offset, SeekOrigin.Begin)
-                    Team_Name = file_db_read.ReadChars(length_name)
+                    Team_Name = Text.Encoding.UTF8.GetString(file_db_read.ReadBytes(length_name - 1))
 
 
                     Frm_Main.ListBox_Database_Teams_Id.Items.Add(Team_Id)
@@ -380,7 +380,7 @@ Module Common
                 Dim end_offset_name As Integer = Reader_1975.BaseStream.Position
                 Dim length_name = end_offset_name - (index * 228 + 50)
                 Reader_1975.BaseStream.Seek(index * 228 + 50, SeekOrigin.Begin)
-                Player_Name = Reader_1975.ReadChars(length_name)
+                Player_Name = Text.Encoding.UTF8.GetString(Reader_1975.ReadBytes(length_name - 1))
 
 
                 Frm_Main.ListBox_Database_Players_Id.Items.Add(Players_Id)
@@ -413,7 +413,7 @@ Module Common
                 Dim end_offset_name As Integer = Reader_1979.BaseStream.Position
                 Dim length_name = end_offset_name - index * 1460
                 Reader_1979.BaseStream.Seek(index * 1460, SeekOrigin.Begin)
-                Team_Name = Reader_1979.ReadChars(length_name)
+                Team_Name = Text.Encoding.UTF8.GetString(Reader_1979.ReadBytes(length_name - 1))
 
 
                 Frm_Main.ListBox_Database_Teams_Id.Items.Add(Team_Id)
@@ -446,7 +446,7 @@ Module Common
                 Dim end_offset_name As Integer = Reader_1985.BaseStream.Position
                 Dim length_name = end_offset_name - (index * 228 + 50)
                 Reader_1985.BaseStream.Seek(index * 228 + 50, SeekOrigin.Begin)
-                Player_Name = Reader_1985.ReadChars(length_name)
+                Player_Name = Text.Encoding.UTF8.GetString(Reader_1985.ReadBytes(length_name - 1))
 
 
                 Frm_Main.ListBox_Database_Players_Id.Items.Add(Players_Id)
@@ -480,7 +480,7 @@ Module Common
                 Dim end_offset_name As Integer = Reader_1988.BaseStream.Position
                 Dim length_name = end_offset_name - index * 1460
                 Reader_1988.BaseStream.Seek(index * 1460, SeekOrigin.Begin)
-                Team_Name = Reader_1988.ReadChars(length_name)
+                Team_Name = Text.Encoding.UTF8.GetString(Reader_1988.ReadBytes(length_name - 1))
 
 
                 Frm_Main.ListBox_Database_Teams_Id.Items.Add(Team_Id)
