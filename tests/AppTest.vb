@@ -95,6 +95,18 @@ Public MustInherit Class AppTest
         Return Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(F) F.GetType().Name = TypeName)
     End Function
 
+    ''' <summary>Runs Act, which must show an error message, and answers that message.</summary>
+    Protected Sub Refused(Act As Action)
+        Dim Caption As String = Nothing
+        Answer(Function() Opened("MessageBoxForm"),
+               Sub(Box)
+                   Caption = Box.Text
+                   Box.Close()
+               End Sub)
+        Act()
+        Assert.Equal("Error", Caption)
+    End Sub
+
     ''' <summary>Answers the next file dialog with FileName, as a user typing it would.</summary>
     Protected Sub AnswerFileDialog(FileName As String)
         Answer(Function() Opened("DialogForm"),

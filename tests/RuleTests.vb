@@ -90,14 +90,7 @@ Public Class RuleTests
     Public Sub Dt0fDatabaseWithAFileMissingSaysSoAndLoadsNothing()
         Settings.Settings_DB_Type = 2
         Settings.Settings_DB_Path = Dt0fFolder(1975, 1979, 1985)
-        Dim Caption As String = Nothing
-        Answer(Function() Opened("MessageBoxForm"),
-               Sub(Box)
-                   Caption = Box.Text
-                   Box.Close()
-               End Sub)
-        App.Common.GetData()
-        Assert.Equal("Error", Caption)
+        Refused(AddressOf App.Common.GetData)
         Assert.Equal(0, Main.ListBox_Database_Players_Id.Items.Count)
     End Sub
 
