@@ -51,21 +51,20 @@ Public Class Frm_Main
     Private Sub RadButtonElement_Open_Click(sender As Object, e As EventArgs) Handles RadButtonElement_Open.Click
         SoundMaster.Open()
     End Sub
-    Private Sub RadButtonElement15_Click(sender As Object, e As EventArgs) Handles RadButtonElement_SoundPreview.Click
+    Private Sub RadButtonElement_SoundPreview_Click(sender As Object, e As EventArgs) Handles RadButtonElement_SoundPreview.Click
         Sound.PreviewSound()
     End Sub
     Private Sub RadGridView_GC_TM_SelectionChanged(sender As Object, e As EventArgs) Handles RadGridView_GC_TM.SelectionChanged
         ' Keeps the last selected row index in settings for CellValueChanged to use.
         If RadGridView_GC_TM.SelectedCells.Count > 0 Then My.Settings.GC_TM_rowindex = RadGridView_GC_TM.SelectedCells(0).RowInfo.Index
     End Sub
-    Private Sub RadButtonElement2_Click(sender As Object, e As EventArgs) Handles RadButtonElement_Delete.Click
+    Private Sub RadButtonElement_Delete_Click(sender As Object, e As EventArgs) Handles RadButtonElement_Delete.Click
         Edit.Delete()
     End Sub
     Private Sub RadGridView_GC_TM_CellValueChanged(sender As Object, e As Telerik.WinControls.UI.GridViewCellEventArgs) Handles RadGridView_GC_TM.CellValueChanged
         ' The row comes from the index stored on selection, not from e. If nothing is selected,
         ' the last stored index is used.
-        Dim GC_TM_row_index = My.Settings.GC_TM_rowindex
-        Edit.GC_TM_DirectApply(GC_TM_row_index)
+        Edit.GC_TM_DirectApply(My.Settings.GC_TM_rowindex)
     End Sub
     Private Sub RadGridView_GC_TM_UserDeletingRow(sender As Object, e As Telerik.WinControls.UI.GridViewRowCancelEventArgs) _
                                                                              Handles RadGridView_GC_TM.UserDeletingRow
