@@ -30,7 +30,7 @@ Partial Class Frm_GC_TM_Add
         Me.RadScrollablePanel1 = New Telerik.WinControls.UI.RadScrollablePanel()
         Me.RadButton_GC_TM_Apply = New Telerik.WinControls.UI.RadButton()
         Me.GroupBox_GC_TM_TS = New System.Windows.Forms.GroupBox()
-        Me.RadDropDownList1 = New Telerik.WinControls.UI.RadDropDownList()
+        Me.RadDropDownList_GC_TM_TeamName = New Telerik.WinControls.UI.RadDropDownList()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.RadDropDownList_GC_TM_TeamType = New Telerik.WinControls.UI.RadDropDownList()
         Me.RadSpinEditor_GC_TM_TeamId = New Telerik.WinControls.UI.RadSpinEditor()
@@ -94,7 +94,7 @@ Partial Class Frm_GC_TM_Add
         Me.RadScrollablePanel1.SuspendLayout()
         CType(Me.RadButton_GC_TM_Apply, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox_GC_TM_TS.SuspendLayout()
-        CType(Me.RadDropDownList1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RadDropDownList_GC_TM_TeamName, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.RadDropDownList_GC_TM_TeamType, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.RadSpinEditor_GC_TM_TeamId, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox_GC_TM_RS.SuspendLayout()
@@ -183,7 +183,7 @@ Partial Class Frm_GC_TM_Add
         'GroupBox_GC_TM_TS
         '
         Me.GroupBox_GC_TM_TS.BackColor = System.Drawing.Color.Transparent
-        Me.GroupBox_GC_TM_TS.Controls.Add(Me.RadDropDownList1)
+        Me.GroupBox_GC_TM_TS.Controls.Add(Me.RadDropDownList_GC_TM_TeamName)
         Me.GroupBox_GC_TM_TS.Controls.Add(Me.Label1)
         Me.GroupBox_GC_TM_TS.Controls.Add(Me.RadDropDownList_GC_TM_TeamType)
         Me.GroupBox_GC_TM_TS.Controls.Add(Me.RadSpinEditor_GC_TM_TeamId)
@@ -196,22 +196,22 @@ Partial Class Frm_GC_TM_Add
         Me.GroupBox_GC_TM_TS.TabStop = False
         Me.GroupBox_GC_TM_TS.Text = "Team Settings"
         '
-        'RadDropDownList1
+        'RadDropDownList_GC_TM_TeamName
         '
-        Me.RadDropDownList1.DropDownAnimationEnabled = True
+        Me.RadDropDownList_GC_TM_TeamName.DropDownAnimationEnabled = True
         RadListDataItem1.Text = "National"
         RadListDataItem1.TextWrap = True
         RadListDataItem2.Text = "Club"
         RadListDataItem2.TextWrap = True
-        Me.RadDropDownList1.Items.Add(RadListDataItem1)
-        Me.RadDropDownList1.Items.Add(RadListDataItem2)
-        Me.RadDropDownList1.Location = New System.Drawing.Point(86, 14)
-        Me.RadDropDownList1.MaxDropDownItems = 0
-        Me.RadDropDownList1.Name = "RadDropDownList1"
-        Me.RadDropDownList1.ShowImageInEditorArea = True
-        Me.RadDropDownList1.Size = New System.Drawing.Size(258, 22)
-        Me.RadDropDownList1.TabIndex = 1
-        Me.RadDropDownList1.ThemeName = "Breeze"
+        Me.RadDropDownList_GC_TM_TeamName.Items.Add(RadListDataItem1)
+        Me.RadDropDownList_GC_TM_TeamName.Items.Add(RadListDataItem2)
+        Me.RadDropDownList_GC_TM_TeamName.Location = New System.Drawing.Point(86, 14)
+        Me.RadDropDownList_GC_TM_TeamName.MaxDropDownItems = 0
+        Me.RadDropDownList_GC_TM_TeamName.Name = "RadDropDownList_GC_TM_TeamName"
+        Me.RadDropDownList_GC_TM_TeamName.ShowImageInEditorArea = True
+        Me.RadDropDownList_GC_TM_TeamName.Size = New System.Drawing.Size(258, 22)
+        Me.RadDropDownList_GC_TM_TeamName.TabIndex = 1
+        Me.RadDropDownList_GC_TM_TeamName.ThemeName = "Breeze"
         '
         'Label1
         '
@@ -874,7 +874,7 @@ Partial Class Frm_GC_TM_Add
         CType(Me.RadButton_GC_TM_Apply, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox_GC_TM_TS.ResumeLayout(False)
         Me.GroupBox_GC_TM_TS.PerformLayout()
-        CType(Me.RadDropDownList1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RadDropDownList_GC_TM_TeamName, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.RadDropDownList_GC_TM_TeamType, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.RadSpinEditor_GC_TM_TeamId, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox_GC_TM_RS.ResumeLayout(False)
@@ -982,6 +982,6 @@ Partial Class Frm_GC_TM_Add
     Friend WithEvents Label50 As System.Windows.Forms.Label
     Friend WithEvents Label51 As System.Windows.Forms.Label
     Friend WithEvents Label52 As System.Windows.Forms.Label
-    Friend WithEvents RadDropDownList1 As Telerik.WinControls.UI.RadDropDownList
+    Friend WithEvents RadDropDownList_GC_TM_TeamName As Telerik.WinControls.UI.RadDropDownList
     Friend WithEvents Label1 As System.Windows.Forms.Label
 End Class

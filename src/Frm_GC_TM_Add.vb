@@ -4,15 +4,15 @@ Public Class Frm_GC_TM_Add
 
         ' The designer's "National" and "Club" entries are cleared so that index i here matches
         ' index i in the database team lists.
-        RadDropDownList1.Items.Clear()
+        RadDropDownList_GC_TM_TeamName.Items.Clear()
 
         For i = 0 To Frm_Main.ListBox_Database_Teams_Names.Items.Count - 1
-            RadDropDownList1.Items.Add(Frm_Main.ListBox_Database_Teams_Names.Items(i))
+            RadDropDownList_GC_TM_TeamName.Items.Add(Frm_Main.ListBox_Database_Teams_Names.Items(i))
         Next
 
         ' Setting index 0 raises SelectedIndexChanged, which fills in the first team's id. It is
         ' skipped when the database list is empty.
-        If RadDropDownList1.Items.Count > 0 Then RadDropDownList1.SelectedIndex = 0
+        If RadDropDownList_GC_TM_TeamName.Items.Count > 0 Then RadDropDownList_GC_TM_TeamName.SelectedIndex = 0
         ' The team type starts at "National", the first designer item.
         RadDropDownList_GC_TM_TeamType.SelectedIndex = 0
     End Sub
@@ -29,11 +29,11 @@ Public Class Frm_GC_TM_Add
         Me.Close()
     End Sub
 
-    Private Sub RadDropDownList1_SelectedIndexChanged(ByVal sender As Object, ByVal e As Telerik.WinControls.UI.Data.PositionChangedEventArgs) Handles RadDropDownList1.SelectedIndexChanged
+    Private Sub RadDropDownList_GC_TM_TeamName_SelectedIndexChanged(ByVal sender As Object, ByVal e As Telerik.WinControls.UI.Data.PositionChangedEventArgs) Handles RadDropDownList_GC_TM_TeamName.SelectedIndexChanged
         Dim CurItem As Integer
         Dim CurTeamId As String
 
-        CurItem = RadDropDownList1.SelectedIndex
+        CurItem = RadDropDownList_GC_TM_TeamName.SelectedIndex
 
         If CurItem > -1 Then
             ' Names and ids are matched by position, so ListBox_Database_Teams_Id must hold the

@@ -28,9 +28,9 @@ Partial Class Frm_GC_TM_MAdd
         Me.RadButton_GC_TM_Apply = New Telerik.WinControls.UI.RadButton()
         Me.GroupBox_GC_TM_TS = New System.Windows.Forms.GroupBox()
         Me.Label3 = New System.Windows.Forms.Label()
-        Me.RadSpinEditor2 = New Telerik.WinControls.UI.RadSpinEditor()
+        Me.RadSpinEditor_GC_TM_Increase = New Telerik.WinControls.UI.RadSpinEditor()
         Me.Label2 = New System.Windows.Forms.Label()
-        Me.RadSpinEditor1 = New Telerik.WinControls.UI.RadSpinEditor()
+        Me.RadSpinEditor_GC_TM_Count = New Telerik.WinControls.UI.RadSpinEditor()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.RadDropDownList_GC_TM_TeamType = New Telerik.WinControls.UI.RadDropDownList()
         Me.RadSpinEditor_GC_TM_TeamId = New Telerik.WinControls.UI.RadSpinEditor()
@@ -41,8 +41,8 @@ Partial Class Frm_GC_TM_MAdd
         Me.RadScrollablePanel1.SuspendLayout()
         CType(Me.RadButton_GC_TM_Apply, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox_GC_TM_TS.SuspendLayout()
-        CType(Me.RadSpinEditor2, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.RadSpinEditor1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RadSpinEditor_GC_TM_Increase, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RadSpinEditor_GC_TM_Count, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.RadDropDownList_GC_TM_TeamType, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.RadSpinEditor_GC_TM_TeamId, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -91,9 +91,9 @@ Partial Class Frm_GC_TM_MAdd
         '
         Me.GroupBox_GC_TM_TS.BackColor = System.Drawing.Color.Transparent
         Me.GroupBox_GC_TM_TS.Controls.Add(Me.Label3)
-        Me.GroupBox_GC_TM_TS.Controls.Add(Me.RadSpinEditor2)
+        Me.GroupBox_GC_TM_TS.Controls.Add(Me.RadSpinEditor_GC_TM_Increase)
         Me.GroupBox_GC_TM_TS.Controls.Add(Me.Label2)
-        Me.GroupBox_GC_TM_TS.Controls.Add(Me.RadSpinEditor1)
+        Me.GroupBox_GC_TM_TS.Controls.Add(Me.RadSpinEditor_GC_TM_Count)
         Me.GroupBox_GC_TM_TS.Controls.Add(Me.Label1)
         Me.GroupBox_GC_TM_TS.Controls.Add(Me.RadDropDownList_GC_TM_TeamType)
         Me.GroupBox_GC_TM_TS.Controls.Add(Me.RadSpinEditor_GC_TM_TeamId)
@@ -115,23 +115,23 @@ Partial Class Frm_GC_TM_MAdd
         Me.Label3.TabIndex = 34
         Me.Label3.Text = "Increase :"
         '
-        'RadSpinEditor2
+        'RadSpinEditor_GC_TM_Increase
         '
-        Me.RadSpinEditor2.Location = New System.Drawing.Point(173, 62)
-        Me.RadSpinEditor2.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
-        Me.RadSpinEditor2.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
-        Me.RadSpinEditor2.Name = "RadSpinEditor2"
+        Me.RadSpinEditor_GC_TM_Increase.Location = New System.Drawing.Point(173, 62)
+        Me.RadSpinEditor_GC_TM_Increase.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
+        Me.RadSpinEditor_GC_TM_Increase.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.RadSpinEditor_GC_TM_Increase.Name = "RadSpinEditor_GC_TM_Increase"
         '
         '
         '
-        Me.RadSpinEditor2.RootElement.AutoSizeMode = Telerik.WinControls.RadAutoSizeMode.WrapAroundChildren
-        Me.RadSpinEditor2.RootElement.StretchVertically = True
-        Me.RadSpinEditor2.ShowBorder = True
-        Me.RadSpinEditor2.Size = New System.Drawing.Size(79, 21)
-        Me.RadSpinEditor2.TabIndex = 3
-        Me.RadSpinEditor2.TabStop = False
-        Me.RadSpinEditor2.ThemeName = "Breeze"
-        Me.RadSpinEditor2.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.RadSpinEditor_GC_TM_Increase.RootElement.AutoSizeMode = Telerik.WinControls.RadAutoSizeMode.WrapAroundChildren
+        Me.RadSpinEditor_GC_TM_Increase.RootElement.StretchVertically = True
+        Me.RadSpinEditor_GC_TM_Increase.ShowBorder = True
+        Me.RadSpinEditor_GC_TM_Increase.Size = New System.Drawing.Size(79, 21)
+        Me.RadSpinEditor_GC_TM_Increase.TabIndex = 3
+        Me.RadSpinEditor_GC_TM_Increase.TabStop = False
+        Me.RadSpinEditor_GC_TM_Increase.ThemeName = "Breeze"
+        Me.RadSpinEditor_GC_TM_Increase.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '
         'Label2
         '
@@ -142,23 +142,23 @@ Partial Class Frm_GC_TM_MAdd
         Me.Label2.TabIndex = 32
         Me.Label2.Text = "Start :"
         '
-        'RadSpinEditor1
+        'RadSpinEditor_GC_TM_Count
         '
-        Me.RadSpinEditor1.Location = New System.Drawing.Point(86, 18)
-        Me.RadSpinEditor1.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
-        Me.RadSpinEditor1.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
-        Me.RadSpinEditor1.Name = "RadSpinEditor1"
+        Me.RadSpinEditor_GC_TM_Count.Location = New System.Drawing.Point(86, 18)
+        Me.RadSpinEditor_GC_TM_Count.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
+        Me.RadSpinEditor_GC_TM_Count.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.RadSpinEditor_GC_TM_Count.Name = "RadSpinEditor_GC_TM_Count"
         '
         '
         '
-        Me.RadSpinEditor1.RootElement.AutoSizeMode = Telerik.WinControls.RadAutoSizeMode.WrapAroundChildren
-        Me.RadSpinEditor1.RootElement.StretchVertically = True
-        Me.RadSpinEditor1.ShowBorder = True
-        Me.RadSpinEditor1.Size = New System.Drawing.Size(79, 21)
-        Me.RadSpinEditor1.TabIndex = 1
-        Me.RadSpinEditor1.TabStop = False
-        Me.RadSpinEditor1.ThemeName = "Breeze"
-        Me.RadSpinEditor1.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.RadSpinEditor_GC_TM_Count.RootElement.AutoSizeMode = Telerik.WinControls.RadAutoSizeMode.WrapAroundChildren
+        Me.RadSpinEditor_GC_TM_Count.RootElement.StretchVertically = True
+        Me.RadSpinEditor_GC_TM_Count.ShowBorder = True
+        Me.RadSpinEditor_GC_TM_Count.Size = New System.Drawing.Size(79, 21)
+        Me.RadSpinEditor_GC_TM_Count.TabIndex = 1
+        Me.RadSpinEditor_GC_TM_Count.TabStop = False
+        Me.RadSpinEditor_GC_TM_Count.ThemeName = "Breeze"
+        Me.RadSpinEditor_GC_TM_Count.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '
         'Label1
         '
@@ -239,8 +239,8 @@ Partial Class Frm_GC_TM_MAdd
         CType(Me.RadButton_GC_TM_Apply, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox_GC_TM_TS.ResumeLayout(False)
         Me.GroupBox_GC_TM_TS.PerformLayout()
-        CType(Me.RadSpinEditor2, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.RadSpinEditor1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RadSpinEditor_GC_TM_Increase, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RadSpinEditor_GC_TM_Count, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.RadDropDownList_GC_TM_TeamType, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.RadSpinEditor_GC_TM_TeamId, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
@@ -255,8 +255,8 @@ Partial Class Frm_GC_TM_MAdd
     Friend WithEvents Label54 As System.Windows.Forms.Label
     Friend WithEvents Label53 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents RadSpinEditor2 As Telerik.WinControls.UI.RadSpinEditor
+    Friend WithEvents RadSpinEditor_GC_TM_Increase As Telerik.WinControls.UI.RadSpinEditor
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents RadSpinEditor1 As Telerik.WinControls.UI.RadSpinEditor
+    Friend WithEvents RadSpinEditor_GC_TM_Count As Telerik.WinControls.UI.RadSpinEditor
     Friend WithEvents Label1 As System.Windows.Forms.Label
 End Class

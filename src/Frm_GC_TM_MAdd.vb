@@ -4,9 +4,9 @@ Public Class Frm_GC_TM_MAdd
 
         My.Settings.Loading = True
 
-        Dim T_Count As Integer = Convert.ToInt32(RadSpinEditor1.Value)
+        Dim T_Count As Integer = Convert.ToInt32(RadSpinEditor_GC_TM_Count.Value)
 
-        Dim Inc_Count As Integer = Convert.ToInt32(RadSpinEditor2.Value)
+        Dim Inc_Count As Integer = Convert.ToInt32(RadSpinEditor_GC_TM_Increase.Value)
 
         ' Count 10, step 3 adds ids Start, Start+3, Start+6 and Start+9, so four teams.
         For I As Integer = 0 To T_Count - 1 Step Inc_Count
@@ -17,9 +17,9 @@ Public Class Frm_GC_TM_MAdd
         Next
 
         ' With a selected cell in the main grid, if the first one is empty, its row is deleted.
-        If Frm_Main.RadGridView_GC_TM.SelectedCells.Count > 0 AndAlso CType(Frm_Main.RadGridView_GC_TM.SelectedCells, System.Collections.ObjectModel.ReadOnlyCollection(Of Telerik.WinControls.UI.GridViewCellInfo)).Item(0).Value = "" Then
+        If Frm_Main.RadGridView_GC_TM.SelectedCells.Count > 0 AndAlso Frm_Main.RadGridView_GC_TM.SelectedCells(0).Value = "" Then
 
-            CType(Frm_Main.RadGridView_GC_TM.SelectedCells, System.Collections.ObjectModel.ReadOnlyCollection(Of Telerik.WinControls.UI.GridViewCellInfo)).Item(0).RowInfo.Delete()
+            Frm_Main.RadGridView_GC_TM.SelectedCells(0).RowInfo.Delete()
 
         End If
 
