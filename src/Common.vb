@@ -33,14 +33,14 @@ Module Common
 
     End Function
     <System.Runtime.InteropServices.DllImport("Binaries\dll\zlib1.dll", EntryPoint:="compressBound", ExactSpelling:=True, CharSet:=CharSet.Unicode, SetLastError:=True, CallingConvention:=CallingConvention.Cdecl)> _
-    Friend Function compressBoundOF(ByVal srcLen As Integer) As Integer
+    Friend Function CompressBound(ByVal srcLen As Integer) As Integer
 
     End Function
 #End Region
     Public Players_Count_inEdit As Int32 = 12000
     Public Teams_Count_inEdit As Int32 = 640
 
-    Public Sub Decompress_1(ByVal inputfile As String, ByVal outputfile As String, ByVal deleteinput As Boolean)
+    Public Sub DecompressFile(ByVal inputfile As String, ByVal outputfile As String, ByVal deleteinput As Boolean)
         If File.ReadAllBytes(inputfile).Length > 0 Then
             Dim filestream As Stream = New FileStream(inputfile, FileMode.Open)
             Dim binreader As New BinaryReader(filestream)
@@ -65,10 +65,10 @@ Module Common
         End If
     End Sub
 
-    Public Sub Compress_1(ByVal inputfile As String, ByVal outputfile As String)
+    Public Sub CompressFile(ByVal inputfile As String, ByVal outputfile As String)
         If File.ReadAllBytes(inputfile).Length > 0 Then
             Dim newinput As Byte() = File.ReadAllBytes(inputfile)
-            Dim sizeofnewout As Int32 = compressBoundOF(newinput.Length)
+            Dim sizeofnewout As Int32 = CompressBound(newinput.Length)
             Dim newoutput As Byte() = New Byte(sizeofnewout) {}
             ' compress sets subsize to the length it wrote.
             Dim subsize As Int32 = newoutput.Length
@@ -276,22 +276,22 @@ Module Common
                     Dim size_block As Integer = 1460                                    ' Size of Block To First Team
                     Dim current_offset As Integer = index * size_block + start_offset_name       ' Current Team Block
                     Dim Team_Id As Integer
-                    Dim Temp_Team_Id_Offset As Integer = 1444
-                    Dim Zro_Id_offset As Integer = 0
+                    Dim Team_Id_Offset As Integer = 1444
+                    Dim name_offset As Integer = 0
                     Dim Team_Name As String                                             ' Variable Team Name To Store
                     Dim temp_byte As Byte                                               ' Temp Data
 
-                    file_db_read.BaseStream.Seek(current_offset + Temp_Team_Id_Offset, SeekOrigin.Begin)
+                    file_db_read.BaseStream.Seek(current_offset + Team_Id_Offset, SeekOrigin.Begin)
                     Team_Id = file_db_read.ReadInt16
 
-                    file_db_read.BaseStream.Seek(current_offset + Zro_Id_offset, SeekOrigin.Begin)
+                    file_db_read.BaseStream.Seek(current_offset + name_offset, SeekOrigin.Begin)
                     temp_byte = file_db_read.ReadByte()
                     While Not temp_byte = 0
                         temp_byte = file_db_read.ReadByte()
                     End While
                     Dim end_offset_name As Integer = file_db_read.BaseStream.Position
-                    Dim length_name = end_offset_name - (current_offset + Zro_Id_offset)
-                    file_db_read.BaseStream.Seek(current_offset + Zro_Id_offset, SeekOrigin.Begin)
+                    Dim length_name = end_offset_name - (current_offset + name_offset)
+                    file_db_read.BaseStream.Seek(current_offset + name_offset, SeekOrigin.Begin)
                     Team_Name = Text.Encoding.UTF8.GetString(file_db_read.ReadBytes(length_name - 1))
 
 
@@ -323,10 +323,10 @@ Module Common
 
 
         Try
-            Decompress_1(file_1975, file_1975 & ".u", False)
-            Decompress_1(file_1979, file_1979 & ".u", False)
-            Decompress_1(file_1985, file_1985 & ".u", False)
-            Decompress_1(file_1988, file_1988 & ".u", False)
+            DecompressFile(file_1975, file_1975 & ".u", False)
+            DecompressFile(file_1979, file_1979 & ".u", False)
+            DecompressFile(file_1985, file_1985 & ".u", False)
+            DecompressFile(file_1988, file_1988 & ".u", False)
             Kill(file_1975)
             Kill(file_1979)
             Kill(file_1985)

@@ -886,9 +886,9 @@ Module Edit
 
     Public Sub GC_TM_Save()
         ' The packed table is written next to the temp file with a .pck suffix, and that file is
-        ' what goes to Compress_1 with the configured output path.
+        ' what goes to CompressFile with the configured output path.
         GC_TM_Pack(temp_gc_teams_file, temp_gc_teams_file + ".pck")
-        Compress_1(temp_gc_teams_file + ".pck", My.Settings.Files_GC_TM)
+        CompressFile(temp_gc_teams_file + ".pck", My.Settings.Files_GC_TM)
     End Sub
 
     Public Sub GC_TM_Pack(ByVal filename As String, ByVal OutFilename As String)

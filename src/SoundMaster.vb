@@ -266,7 +266,7 @@ Module SoundMaster
         End If
         System.IO.Directory.CreateDirectory(TempFolder)
         System.IO.File.Copy(FileName, TempFolder & tempFilename, True)
-        Common.Decompress_1(TempFolder & tempFilename, TempFolder & tempFilename & ".u", True)
+        Common.DecompressFile(TempFolder & tempFilename, TempFolder & tempFilename & ".u", True)
         Common.UnPackfile(TempFolder & tempFilename & ".u")
         Return FileName
     End Function

@@ -186,7 +186,7 @@ Public MustInherit Class AppTest
         Return Record.ToArray()
     End Function
 
-    ''' <summary>Writes a table of records (count first when Counted) packed by GC_TM_Pack and compressed by Compress_1.</summary>
+    ''' <summary>Writes a table of records (count first when Counted) packed by GC_TM_Pack and compressed by CompressFile.</summary>
     Protected Shared Function GameFile(Name As String, Records As IEnumerable(Of Byte()), Optional Counted As Boolean = True) As String
         Dim Table As New MemoryStream
         If Counted Then Table.Write(BitConverter.GetBytes(CUInt(Records.Count)), 0, 4)
@@ -196,7 +196,7 @@ Public MustInherit Class AppTest
         Dim Raw As String = Path.GetFullPath(Name & ".raw")
         File.WriteAllBytes(Raw, Table.ToArray())
         App.Edit.GC_TM_Pack(Raw, Raw & ".pck")
-        App.Common.Compress_1(Raw & ".pck", Path.GetFullPath(Name))
+        App.Common.CompressFile(Raw & ".pck", Path.GetFullPath(Name))
         Return Path.GetFullPath(Name)
     End Function
 

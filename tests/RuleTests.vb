@@ -17,11 +17,11 @@ Public Class RuleTests
         Dim Packed As Byte() = File.ReadAllBytes("table.pck")
         Assert.Equal({1, 8, 32, Table.Length}, {0, 4, 8, 12}.Select(Function(At) BitConverter.ToInt32(Packed, At)))
         Assert.Equal(Table, Packed.Skip(32))
-        App.Common.Compress_1("table.pck", "table.bin")
+        App.Common.CompressFile("table.pck", "table.bin")
         Dim Game As Byte() = File.ReadAllBytes("table.bin")
         Assert.Equal("WESYS", Text.Encoding.ASCII.GetString(Game, 3, 5))
         Assert.Equal({Game.Length - 16, Packed.Length}, {BitConverter.ToInt32(Game, 8), BitConverter.ToInt32(Game, 12)})
-        App.Common.Decompress_1("table.bin", "table.u", False)
+        App.Common.DecompressFile("table.bin", "table.u", False)
         Assert.Equal(Packed, File.ReadAllBytes("table.u"))
         App.Common.UnPackfile("table.u")
         Assert.Equal(Table, File.ReadAllBytes("table.u.upk/file_0"))
@@ -30,8 +30,8 @@ Public Class RuleTests
         Dim Noise(999) As Byte
         Call New Random(1).NextBytes(Noise)
         File.WriteAllBytes("noise", Noise)
-        App.Common.Compress_1("noise", "noise.bin")
-        App.Common.Decompress_1("noise.bin", "noise.u", False)
+        App.Common.CompressFile("noise", "noise.bin")
+        App.Common.DecompressFile("noise.bin", "noise.u", False)
         Assert.Equal(Noise, File.ReadAllBytes("noise.u"))
     End Sub
 
