@@ -33,9 +33,8 @@ Public Class Decrypt
     ''' <param name="output">out file path</param>
     ''' <remarks></remarks>
     Public Shared Sub DecryptFile(ByVal input As String, ByVal output As String)
-        Dim in_path As String = input
         Dim data As Byte()
-        data = System.IO.File.ReadAllBytes(in_path)
+        data = System.IO.File.ReadAllBytes(input)
 
         _decrypt(data, data.Length)
         System.IO.File.WriteAllBytes(output, data)

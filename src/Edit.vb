@@ -925,7 +925,7 @@ Module Edit
         ' --------- contents 1
         Contents1_Size = Inputfile.Length
         ' The single entry sits right after the header, at offset 8.
-        Dim Contents1_Info As UInteger = 0 + Header
+        Dim Contents1_Info As UInteger = Header
         bw.BaseStream.Seek(Contents1_Info, SeekOrigin.Begin)
         bw.Write(Contents1_Offset)
         bw.Write(Contents1_Size)

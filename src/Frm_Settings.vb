@@ -19,8 +19,7 @@ Public Class Frm_Settings
             Dim name As String = RadTextBox_GF_ComFile.Text
             ' This keeps only the file name, after the last \ or /. For example, "C:\x\dt00_x.img"
             ' gives "dt00_x.img". With neither, LastIndexOfAny returns -1, so the whole text is kept.
-            Dim number As String = name.Substring(name.LastIndexOfAny({"\"c, "/"c}) + 1)
-            My.Settings.Settings_ComName = number
+            My.Settings.Settings_ComName = name.Substring(name.LastIndexOfAny({"\"c, "/"c}) + 1)
         End If
 
         ' DB type 1 means an edit file and 2 means a folder. If neither button is checked, the

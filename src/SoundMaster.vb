@@ -3,7 +3,7 @@ Module SoundMaster
     ''' Relative path, so it resolves against the process's current directory, not the executable's
     ''' folder.
     ''' </summary>
-    Public TempFolder As String = "Binaries" + "\" + "temp" + "\"
+    Public TempFolder As String = "Binaries\temp\"
     Public tempFilename_GC_TM As String = "gc_tm_file"
     Public tempFilename_GC_PL As String = "gc_pl_file"
     Public tempFilename_SA_TM As String = "sa_tm_file"
@@ -147,7 +147,6 @@ Module SoundMaster
 
         If Frm_Main.RadPageView_Main.SelectedPage.Text = "Chants" Then
 
-            Frm_Main.RadRibbonBarGroup_Edit.Enabled = False
             My.Settings.CurrentAdxSlot = 0
             Frm_Main.RadRibbonBarGroup_Edit.Enabled = False
             Frm_Main.RadRibbonBarGroup_SoundOptions.Enabled = False
