@@ -182,18 +182,26 @@ Module Common
         If Directory.Exists(Img_Path) Then
             Dim filenames As String() = Directory.GetFiles(Img_Path)
             For Each file As String In filenames
-                Dim file_orginal_name = file.Substring(file.LastIndexOf("\") + 1)
-                ' The slot number is the part between the last "_" and the last "."; a file without
-                ' one is passed over.
+                ' A file with no slot number in its name is passed over.
                 Dim file_id As Integer
-                Dim id_length As Integer = file_orginal_name.LastIndexOf(".") - 1 - file_orginal_name.LastIndexOf("_")
-                If id_length < 0 OrElse Not Integer.TryParse(file_orginal_name.Substring(file_orginal_name.LastIndexOf("_") + 1, id_length), file_id) Then Continue For
+                If Not TryGetFileSlot(file, file_id) Then Continue For
                 If file_id = Index Then
                     System.IO.File.Copy(file, SoundMaster.TempFolder & temp_folder_name & Img_tempName & "_U_" & Index, True)
                 End If
             Next
         End If
     End Sub
+
+    ''' <summary>
+    ''' Reads the slot number from a file's name: the part between the last "_" and the last ".".
+    ''' For example, "unnamed_12.adx" gives 12. False when there is no whole number there.
+    ''' </summary>
+    Public Function TryGetFileSlot(ByVal FileName As String, ByRef Slot As Integer) As Boolean
+        Dim Name As String = FileName.Substring(FileName.LastIndexOf("\") + 1)
+        Dim SlotStart As Integer = Name.LastIndexOf("_") + 1
+        Dim SlotEnd As Integer = Name.LastIndexOf(".")
+        Return SlotEnd >= SlotStart AndAlso Integer.TryParse(Name.Substring(SlotStart, SlotEnd - SlotStart), Slot)
+    End Function
 
     Public Function SelectFolder()
         Dim folder As New FolderBrowserDialog

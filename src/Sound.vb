@@ -175,18 +175,14 @@ Module Sound
             Dim ImgPath As String = My.Settings.Settings_Com_img
             Dim KServerPath As String = My.Settings.Settings_KF_img & "\" & My.Settings.Settings_ComName
             If Not My.Settings.Settings_KF_img = "" Then
-                ' Slot numbers come from each file name, taken between the last "_" and the last
-                ' ".". For example, "unnamed_12.adx" gives SlotStart = 8, SlotEnd = 10 and slot 12.
-                ' A name with no dot there, or with a non-numeric part, is passed over.
+                ' Slot numbers come from each file name (see Common.TryGetFileSlot). A name with no
+                ' slot number is passed over.
                 ' The img's folder in the kitserver folder is made by the first import into it.
                 System.IO.Directory.CreateDirectory(KServerPath)
                 Dim files As String() = System.IO.Directory.GetFiles(KServerPath)
                 For Each file In files
-                    Dim Name = file.Substring(file.LastIndexOf("\") + 1)
-                    Dim SlotStart As Integer = Name.LastIndexOf("_") + 1
-                    Dim SlotEnd As Integer = Name.LastIndexOf(".")
                     Dim FileSlot As Integer
-                    If SlotEnd < SlotStart OrElse Not Integer.TryParse(Name.Substring(SlotStart, SlotEnd - SlotStart), FileSlot) Then Continue For
+                    If Not Common.TryGetFileSlot(file, FileSlot) Then Continue For
                     ' Every file with this slot number is removed, whatever its prefix, so only
                     ' the copy written below is left for the slot.
                     If FileSlot = Slot Then
