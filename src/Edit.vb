@@ -489,6 +489,16 @@ Module Edit
     End Sub
 
 
+    ''' <summary>
+    ''' The Edit and Add dialogs' check: every value box must hold a whole number that fits its
+    ''' UInt32 field. Otherwise an error is shown and False returned.
+    ''' </summary>
+    Public Function GC_TM_ValuesValid(ByVal Values As Control) As Boolean
+        If Values.Controls.OfType(Of Telerik.WinControls.UI.RadTextBox)().All(Function(Box) UInteger.TryParse(Box.Text, Nothing)) Then Return True
+        MsgBox("Each value must be a whole number from 0 to 4294967295.", vbOKOnly, "Error")
+        Return False
+    End Function
+
     Public Sub GC_TM_DirectApply(ByVal Team_Index As Integer)
         ' Add and MAdd set Loading to True while they fill a new grid row, so during that time
         ' this method leaves the file untouched.

@@ -18,12 +18,8 @@ Public Class Frm_GC_TM_Add
     End Sub
 
     Private Sub RadButton_GC_TM_Apply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadButton_GC_TM_Apply.Click
-        ' Every value box must hold a whole number that fits its UInt32 field, or the file is left
-        ' as it is and the dialog stays open.
-        If GroupBox_GC_TM_RS.Controls.OfType(Of Telerik.WinControls.UI.RadTextBox)().Any(Function(Box) Not UInteger.TryParse(Box.Text, Nothing)) Then
-            MsgBox("Each value must be a whole number from 0 to 4294967295.", vbOKOnly, "Error")
-            Exit Sub
-        End If
+        ' A refused value leaves the file as it is and the dialog open.
+        If Not GC_TM_ValuesValid(GroupBox_GC_TM_RS) Then Exit Sub
         ' The team is added before the form closes, and the form closes whatever GC_TM_Add does.
         GC_TM_Add()
         Me.Close()
